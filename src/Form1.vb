@@ -6,9 +6,15 @@ Public Class Form1
     Dim dtmSystemDate As Date
     Dim dtmSystemTime As Date
    
+    Private Function NumbersEntered() As Boolean
+        If IsNumeric(txtNumber1.Text) AndAlso IsNumeric(txtNumber2.Text) Then Return True
+        MessageBox.Show("Enter a number in each box.", "TDT v 1.0", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Return False
+    End Function
    
     Private Sub btnPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlus.Click
-        ' CDbl throws if either box is empty or not numeric, so txtAnswer keeps its old text.
+        ' If either box is empty or not numeric, a message is shown and txtAnswer keeps its old text.
+        If Not NumbersEntered() Then Return
         dblCalculator = CDbl(txtNumber1.Text) + CDbl(txtNumber2.Text)
 
 
@@ -17,12 +23,14 @@ Public Class Form1
     End Sub
 
     Private Sub btnMinus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMinus.Click
+        If Not NumbersEntered() Then Return
         dblCalculator = CDbl(txtNumber1.Text) - CDbl(txtNumber2.Text)
         txtAnswer.Text = dblCalculator.ToString
 
     End Sub
 
     Private Sub btnMultiply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMultiply.Click
+        If Not NumbersEntered() Then Return
         dblCalculator = CDbl(txtNumber1.Text) * CDbl(txtNumber2.Text)
         txtAnswer.Text = dblCalculator.ToString
     End Sub
@@ -30,6 +38,7 @@ Public Class Form1
     Private Sub btnDivide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDivide.Click
         ' Double division does not throw on a zero divisor: 1 / 0 shows Infinity and 0 / 0 shows
         ' NaN.
+        If Not NumbersEntered() Then Return
         dblCalculator = CDbl(txtNumber1.Text) / CDbl(txtNumber2.Text)
         txtAnswer.Text = dblCalculator.ToString
     End Sub

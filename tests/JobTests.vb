@@ -5,6 +5,29 @@ Public Class JobTests
         Return form
     End Function
 
+    ''' <summary>Clicks the button and closes the message box it opens; returns its caption and text.</summary>
+    Private Shared Function ClickAndReadMessage(form As Form1, button As Button) As String()
+        Dim caption As String = Nothing, text As String = Nothing
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick,
+                Sub()
+                    For Each open As Form In Application.OpenForms
+                        If open IsNot form Then
+                            caption = open.Text
+                            ' Mono's message box keeps its message in this field.
+                            text = CStr(open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(open))
+                            open.Close()
+                            closer.Stop()
+                            Exit For
+                        End If
+                    Next
+                End Sub
+            closer.Start()
+            button.PerformClick()
+        End Using
+        Return {caption, text}
+    End Function
+
     <Fact>
     Public Sub CalculatorAppliesEachOperatorAndItsRules()
         Using form = ShownForm()
@@ -28,10 +51,10 @@ Public Class JobTests
             Assert.Equal("NaN", form.txtAnswer.Text)
 
             form.txtNumber1.Text = ""
-            Assert.ThrowsAny(Of InvalidCastException)(Sub() form.btnPlus.PerformClick())
+            Assert.Equal({"TDT v 1.0", "Enter a number in each box."}, ClickAndReadMessage(form, form.btnPlus))
             form.txtNumber1.Text = "5"
             form.txtNumber2.Text = "abc"
-            Assert.ThrowsAny(Of InvalidCastException)(Sub() form.btnMultiply.PerformClick())
+            Assert.Equal("Enter a number in each box.", ClickAndReadMessage(form, form.btnMultiply)(1))
             Assert.Equal("NaN", form.txtAnswer.Text)
         End Using
     End Sub
@@ -63,27 +86,10 @@ Public Class JobTests
     <Fact>
     Public Sub AboutShowsTheToolAndItsAuthor()
         Using form = ShownForm()
-            Dim caption As String = Nothing, text As String = Nothing
-            Using closer As New Timer With {.Interval = 200}
-                AddHandler closer.Tick,
-                    Sub()
-                        For Each open As Form In Application.OpenForms
-                            If open IsNot form Then
-                                caption = open.Text
-                                ' Mono's message box keeps its message in this field.
-                                text = CStr(open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(open))
-                                open.Close()
-                                closer.Stop()
-                                Exit For
-                            End If
-                        Next
-                    End Sub
-                closer.Start()
-                form.Button2.PerformClick()
-            End Using
-            Assert.Equal("TDT v 1.0", caption)
-            Assert.Contains("The Desktop Tool v 1.0", text)
-            Assert.Contains("by Quavivo Ralverio", text)
+            Dim shown = ClickAndReadMessage(form, form.Button2)
+            Assert.Equal("TDT v 1.0", shown(0))
+            Assert.Contains("The Desktop Tool v 1.0", shown(1))
+            Assert.Contains("by Quavivo Ralverio", shown(1))
         End Using
     End Sub
 
