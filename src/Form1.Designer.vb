@@ -34,8 +34,8 @@ Partial Class Form1
         Me.btnDivide = New System.Windows.Forms.Button()
         Me.txtAnswer = New System.Windows.Forms.TextBox()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btnCopyToInput = New System.Windows.Forms.Button()
+        Me.btnAbout = New System.Windows.Forms.Button()
         Me.MonthCalendar1 = New System.Windows.Forms.MonthCalendar()
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser()
         Me.btnPandoraOFF = New System.Windows.Forms.Button()
@@ -127,23 +127,23 @@ Partial Class Form1
         Me.NotifyIcon1.Text = "NotifyIcon1"
         Me.NotifyIcon1.Visible = True
         '
-        'Button1
+        'btnCopyToInput
         '
-        Me.Button1.Location = New System.Drawing.Point(8, 251)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(120, 23)
-        Me.Button1.TabIndex = 11
-        Me.Button1.Text = "Copy to Input"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnCopyToInput.Location = New System.Drawing.Point(8, 251)
+        Me.btnCopyToInput.Name = "btnCopyToInput"
+        Me.btnCopyToInput.Size = New System.Drawing.Size(120, 23)
+        Me.btnCopyToInput.TabIndex = 11
+        Me.btnCopyToInput.Text = "Copy to Input"
+        Me.btnCopyToInput.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnAbout
         '
-        Me.Button2.Location = New System.Drawing.Point(344, 222)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(78, 49)
-        Me.Button2.TabIndex = 12
-        Me.Button2.Text = "About"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnAbout.Location = New System.Drawing.Point(344, 222)
+        Me.btnAbout.Name = "btnAbout"
+        Me.btnAbout.Size = New System.Drawing.Size(78, 49)
+        Me.btnAbout.TabIndex = 12
+        Me.btnAbout.Text = "About"
+        Me.btnAbout.UseVisualStyleBackColor = True
         '
         'MonthCalendar1
         '
@@ -205,8 +205,8 @@ Partial Class Form1
         Me.Controls.Add(Me.btnPandoraOFF)
         Me.Controls.Add(Me.MonthCalendar1)
         Me.Controls.Add(Me.WebBrowser1)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnAbout)
+        Me.Controls.Add(Me.btnCopyToInput)
         Me.Controls.Add(Me.lblTime)
         Me.Controls.Add(Me.txtAnswer)
         Me.Controls.Add(Me.btnDivide)
@@ -235,8 +235,8 @@ Partial Class Form1
     Friend WithEvents btnDivide As System.Windows.Forms.Button
     Friend WithEvents txtAnswer As System.Windows.Forms.TextBox
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnCopyToInput As System.Windows.Forms.Button
+    Friend WithEvents btnAbout As System.Windows.Forms.Button
     Friend WithEvents MonthCalendar1 As System.Windows.Forms.MonthCalendar
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents btnPandoraOFF As System.Windows.Forms.Button

@@ -43,7 +43,7 @@ Public Class Form1
         txtAnswer.Text = dblCalculator.ToString
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnCopyToInput_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopyToInput.Click
         ' Appends with no separator, so copying 5 and then 2 leaves 52 in the notes.
         richtxtInput.Text &= txtAnswer.Text
 
@@ -58,7 +58,7 @@ Public Class Form1
         richtxtInput.Focus()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btnAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbout.Click
         MessageBox.Show("The Desktop Tool v 1.0" & ControlChars.Lf _
 & "by Quavivo Ralverio" & ControlChars.Lf _
 & "2008 CalvaLin", "TDT v 1.0", MessageBoxButtons.OK, _

@@ -64,9 +64,9 @@ Public Class JobTests
         Using form = ShownForm()
             form.richtxtInput.Text = "total "
             form.txtAnswer.Text = "5"
-            form.Button1.PerformClick()
+            form.btnCopyToInput.PerformClick()
             form.txtAnswer.Text = "2"
-            form.Button1.PerformClick()
+            form.btnCopyToInput.PerformClick()
             Assert.Equal("total 52", form.richtxtInput.Text)
         End Using
     End Sub
@@ -86,7 +86,7 @@ Public Class JobTests
     <Fact>
     Public Sub AboutShowsTheToolAndItsAuthor()
         Using form = ShownForm()
-            Dim shown = ClickAndReadMessage(form, form.Button2)
+            Dim shown = ClickAndReadMessage(form, form.btnAbout)
             Assert.Equal("TDT v 1.0", shown(0))
             Assert.Contains("The Desktop Tool v 1.0", shown(1))
             Assert.Contains("by Quavivo Ralverio", shown(1))
